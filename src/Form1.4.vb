@@ -547,6 +547,10 @@ Partial Public Class Form1
 
 
     End Sub
+    Private Sub btnConvClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvClear.Click
+        txtToConvert.Text = ""
+        txtConvAnswer.Text = ""
+    End Sub
 
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDenom.TextChanged
 
@@ -728,6 +732,15 @@ Partial Public Class Form1
             txtCIInterest.Text = amount
 
         End If
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+
+        txtCIprincipal.Text = ""
+        txtCIRate.Text = ""
+        txtCIYears.Text = ""
+        txtCIInterest.Text = ""
+
     End Sub
 
     Private Sub txtCIInterest_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCIInterest.TextChanged
