@@ -293,21 +293,21 @@ Partial Public Class Form1
         'This funk checks what value is given, and adds accorddingly
         Dim total As Integer
 
-        ' Each box adds its own weight when filled (base 9, height 15, hypotenuse 20) and 2
-        ' otherwise, so every pair of filled boxes gives a different total for btnPyCalc_Click to
+        ' Each box adds its own weight when filled (base 9, height 15, hypotenuse 20) and 2 when
+        ' empty or 0, so every pair of filled boxes gives a different total for btnPyCalc_Click to
         ' branch on.
-        If txtPyBase.Text = "" Or "0" Then
+        If txtPyBase.Text = "" Or txtPyBase.Text = "0" Then
             total = total + 2
         Else
             total = total + 9
         End If
 
-        If txtPyHeight.Text = "" Or "0" Then
+        If txtPyHeight.Text = "" Or txtPyHeight.Text = "0" Then
             total = total + 2
         Else
             total = total + 15
         End If
-        If txtPyHypo.Text = "" Or "0" Then
+        If txtPyHypo.Text = "" Or txtPyHypo.Text = "0" Then
             total = total + 2
         Else
             total = total + 20
@@ -632,7 +632,11 @@ Partial Public Class Form1
             Dim pyheight As Decimal = txtPyHeight.Text
             Dim pyhypo As Decimal = txtPyHypo.Text
             ' The hypotenuse must be longer than the given side; otherwise Math.Sqrt gets a
-            ' negative number and returns NaN, which Decimal cannot hold.
+            ' negative number and returns NaN, which Decimal cannot hold, so it is refused.
+            If pyhypo < pyheight Then
+                MsgBox("The hypotenuse must be longer than the height")
+                Exit Sub
+            End If
             pybase = Math.Sqrt(((pyhypo ^ 2) - (pyheight ^ 2)))
 
             txtPyBase.Text = pybase
@@ -643,6 +647,10 @@ Partial Public Class Form1
             Dim pybase As Decimal = txtPyBase.Text
             Dim pyhypo As Decimal = txtPyHypo.Text
             Dim pyheight As Decimal
+            If pyhypo < pybase Then
+                MsgBox("The hypotenuse must be longer than the base")
+                Exit Sub
+            End If
             pyheight = Math.Sqrt(((pyhypo ^ 2) - (pybase ^ 2)))
 
             txtPyHeight.Text = pyheight

@@ -272,6 +272,13 @@ Public Class Form1Tests
             Assert.True(f.do_cmd_type_check(0) < 26)
             f.txtPyBase.Text = "3" : f.txtPyHeight.Text = "4"
             Assert.Equal(44, f.do_cmd_type_check(0))
+            ' A hypotenuse shorter than the given side is refused, and the missing side stays blank.
+            f.txtPyBase.Text = "" : f.txtPyHypo.Text = "3"
+            Assert.True(ShowsMessage(Sub() f.btnPyCalc.PerformClick()))
+            Assert.Equal("", f.txtPyBase.Text)
+            f.txtPyBase.Text = "4" : f.txtPyHeight.Text = ""
+            Assert.True(ShowsMessage(Sub() f.btnPyCalc.PerformClick()))
+            Assert.Equal("", f.txtPyHeight.Text)
         End Using
     End Sub
 
