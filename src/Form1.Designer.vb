@@ -77,7 +77,7 @@ Partial Public Class Form1
     Friend WithEvents txtwhole As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents txtFracAnswer As System.Windows.Forms.TextBox
-    Friend WithEvents s As System.Windows.Forms.TabPage
+    Friend WithEvents Shapes As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label

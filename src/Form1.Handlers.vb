@@ -552,7 +552,7 @@ Partial Public Class Form1
         txtConvAnswer.Text = ""
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDenom.TextChanged
+    Private Sub txtDenom_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDenom.TextChanged
 
     End Sub
 

@@ -68,7 +68,7 @@ Partial Class Form1
         Me.txtNum = New System.Windows.Forms.TextBox
         Me.txtwhole = New System.Windows.Forms.TextBox
         Me.btnFracConv = New System.Windows.Forms.Button
-        Me.s = New System.Windows.Forms.TabPage
+        Me.Shapes = New System.Windows.Forms.TabPage
         Me.GroupBox5 = New System.Windows.Forms.GroupBox
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
@@ -167,7 +167,7 @@ Partial Class Form1
         Me.Calculator.SuspendLayout()
         Me.TabPage2.SuspendLayout()
         Me.TabPage1.SuspendLayout()
-        Me.s.SuspendLayout()
+        Me.Shapes.SuspendLayout()
         Me.GroupBox5.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -185,7 +185,7 @@ Partial Class Form1
         Me.TabControl1.Controls.Add(Me.Calculator)
         Me.TabControl1.Controls.Add(Me.TabPage2)
         Me.TabControl1.Controls.Add(Me.TabPage1)
-        Me.TabControl1.Controls.Add(Me.s)
+        Me.TabControl1.Controls.Add(Me.Shapes)
         Me.TabControl1.Controls.Add(Me.TabPage3)
         Me.TabControl1.Controls.Add(Me.TabPage4)
         Me.TabControl1.Controls.Add(Me.TabPage5)
@@ -757,17 +757,17 @@ Partial Class Form1
         '
         's
         '
-        Me.s.Controls.Add(Me.GroupBox5)
-        Me.s.Controls.Add(Me.GroupBox4)
-        Me.s.Controls.Add(Me.GroupBox3)
-        Me.s.Controls.Add(Me.GroupBox2)
-        Me.s.Controls.Add(Me.GroupBox1)
-        Me.s.Location = New System.Drawing.Point(4, 22)
-        Me.s.Name = "s"
-        Me.s.Size = New System.Drawing.Size(700, 527)
-        Me.s.TabIndex = 3
-        Me.s.Text = "Perimeter/Area/Volume"
-        Me.s.UseVisualStyleBackColor = True
+        Me.Shapes.Controls.Add(Me.GroupBox5)
+        Me.Shapes.Controls.Add(Me.GroupBox4)
+        Me.Shapes.Controls.Add(Me.GroupBox3)
+        Me.Shapes.Controls.Add(Me.GroupBox2)
+        Me.Shapes.Controls.Add(Me.GroupBox1)
+        Me.Shapes.Location = New System.Drawing.Point(4, 22)
+        Me.Shapes.Name = "Shapes"
+        Me.Shapes.Size = New System.Drawing.Size(700, 527)
+        Me.Shapes.TabIndex = 3
+        Me.Shapes.Text = "Perimeter/Area/Volume"
+        Me.Shapes.UseVisualStyleBackColor = True
         '
         'GroupBox5
         '
@@ -1652,7 +1652,7 @@ Partial Class Form1
         Me.TabPage2.PerformLayout()
         Me.TabPage1.ResumeLayout(False)
         Me.TabPage1.PerformLayout()
-        Me.s.ResumeLayout(False)
+        Me.Shapes.ResumeLayout(False)
         Me.GroupBox5.ResumeLayout(False)
         Me.GroupBox5.PerformLayout()
         Me.GroupBox4.ResumeLayout(False)

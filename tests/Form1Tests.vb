@@ -201,7 +201,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Square_perimeter_area_volume_and_clear()
-        Using f = Open(Function(x) x.s)
+        Using f = Open(Function(x) x.Shapes)
             f.txtSLength.Text = "3" : f.txtSWidth.Text = "4"
             Press(f.btnSCalc)
             Assert.Equal("14", f.txtSPerimeter.Text)
@@ -217,7 +217,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Circle_and_sphere_and_clear()
-        Using f = Open(Function(x) x.s)
+        Using f = Open(Function(x) x.Shapes)
             f.txtCRadius.Text = "3"
             Press(f.btnCCalc)
             Assert.Equal("18.84", f.txtCPerimeter.Text)
@@ -231,7 +231,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Triangle_pyramid_and_cone_with_clear()
-        Using f = Open(Function(x) x.s)
+        Using f = Open(Function(x) x.Shapes)
             f.txtTBase.Text = "6" : f.txtTHeight.Text = "4"
             Press(f.btnTCalc)
             Assert.Equal("12", f.txtTArea.Text)
