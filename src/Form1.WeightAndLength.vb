@@ -32,18 +32,18 @@ Partial Public Class Form1
         Dim Answer As Decimal
         ' The Double product is narrowed back to Decimal on assignment, so this result carries
         ' Double precision rather than Decimal precision. 100 g gives 3.53 oz.
-        Answer = Convert.ToDouble(varnum) * 0.0353
+        Answer = varnum * 0.0353
         txtConvAnswer.Text = Answer
       Case "Pounds" ' change grams to pounds
         Dim Answer As Decimal
         ' Grams go to kilograms in Decimal first, then 2.2046 lb per kg is applied, so 500 g gives
         ' 1.1023 lb.
-        Answer = Convert.ToDouble(varnum / 1000) * 2.2046
+        Answer = varnum / 1000 * 2.2046
         txtConvAnswer.Text = Answer
       Case "Tons" ' change grams to tons
         Dim Answer As Decimal
         ' A ton here is 2000 lb, so 1000000 g is 2204.6 lb, which is 1.1023 tons.
-        Answer = Convert.ToDouble(varnum / 1000) * 2.2046 / 2000
+        Answer = varnum / 1000 * 2.2046 / 2000
         txtConvAnswer.Text = Answer
     End Select
   End Function
@@ -69,16 +69,16 @@ Partial Public Class Form1
         txtConvAnswer.Text = Answer
       Case "Ounces" ' change kilograms to ounces
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 1000) * 0.0353
+        Answer = varnum * 1000 * 0.0353
         txtConvAnswer.Text = Answer
       Case "Pounds" ' change kilograms to pounds
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) * 2.2046
+        Answer = varnum * 2.2046
         txtConvAnswer.Text = Answer
       Case "Tons" ' change kilograms to tons
         Dim Answer As Decimal
         ' 1000 kg gives 2204.6 lb, which is 1.1023 tons.
-        Answer = Convert.ToDouble(varnum) * 2.2046 / 2000
+        Answer = varnum * 2.2046 / 2000
         txtConvAnswer.Text = Answer
     End Select
   End Function
@@ -91,11 +91,11 @@ Partial Public Class Form1
       Case "Milligrams" 'change ounces to milligrams
         Dim Answer As Decimal
         ' 28.35 g per ounce, so 2 oz gives 56.7 g or 56700 mg.
-        Answer = Convert.ToDouble(varnum) * 28.35 * 1000
+        Answer = varnum * 28.35 * 1000
         txtConvAnswer.Text = Answer
       Case "Grams" ' Change ounces to grams
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) * 28.35
+        Answer = varnum * 28.35
         txtConvAnswer.Text = Answer
       Case "Ounces" ' Change ounces to ounce
         Dim Answer As Decimal
@@ -103,7 +103,7 @@ Partial Public Class Form1
         txtConvAnswer.Text = Answer
       Case "Kilograms" ' change ounces to kilograms
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) * 28.35 / 1000
+        Answer = varnum * 28.35 / 1000
         txtConvAnswer.Text = Answer
       Case "Pounds" ' change ounces to pounds
         Dim Answer As Decimal
@@ -127,15 +127,15 @@ Partial Public Class Form1
         Dim Answer As Decimal
         ' Milligrams use 453592.37 mg per pound, while Grams and Kilograms below use 0.4536 kg per
         ' pound, so 1 lb shows 453592.37 mg but 453.6 g.
-        Answer = Convert.ToDouble(varnum) * 453592.37
+        Answer = varnum * 453592.37
         txtConvAnswer.Text = Answer
       Case "Grams" ' Change pounds to grams
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) * 0.4536 * 1000
+        Answer = varnum * 0.4536 * 1000
         txtConvAnswer.Text = Answer
       Case "Kilograms" ' Change pounds to kilogram
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) * 0.4536
+        Answer = varnum * 0.4536
         txtConvAnswer.Text = Answer
       Case "Ounces" ' change pounds to ounces
         Dim Answer As Decimal
@@ -166,11 +166,11 @@ Partial Public Class Form1
       Case "Grams" ' Change tons to grams
         Dim Answer As Decimal
         ' The same 2000 lb ton scaled down, so 1 ton gives 907184.74 g or 907.18474 kg.
-        Answer = Convert.ToDouble(varnum) * 907184.74
+        Answer = varnum * 907184.74
         txtConvAnswer.Text = Answer
       Case "Kilograms" ' Change tons to kilograms
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) * 907.18474
+        Answer = varnum * 907.18474
         txtConvAnswer.Text = Answer
       Case "Ounces" ' Change tons to ounces
         Dim Answer As Decimal
@@ -238,20 +238,20 @@ Partial Public Class Form1
         Dim Answer As Decimal
         ' The division by 10 runs in Decimal before the Double step. At 2.54 cm per inch, 254 mm
         ' gives 10 in.
-        Answer = Convert.ToDouble(varnum / 10) / 2.54
+        Answer = varnum / 10 / 2.54
         txtConvAnswer.Text = Answer
       Case "Feet" ' change millimeters to feet
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum / 10) / 2.54 / 12.0
+        Answer = varnum / 10 / 2.54 / 12.0
         txtConvAnswer.Text = Answer
       Case "Yards" ' change millimeters to yards
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum / 10) / 2.54 / 12.0 / 3.0
+        Answer = varnum / 10 / 2.54 / 12.0 / 3.0
         txtConvAnswer.Text = Answer
       Case "Miles" ' change millimeters to miles
         Dim Answer As Decimal
         ' Inches go to feet, then 5280 ft per mile applies, so 1609344 mm gives 1 mile.
-        Answer = Convert.ToDouble(varnum / 10) / 2.54 / 12.0 / 5280.0
+        Answer = varnum / 10 / 2.54 / 12.0 / 5280.0
         txtConvAnswer.Text = Answer
     End Select
   End Function
@@ -279,19 +279,19 @@ Partial Public Class Form1
         txtConvAnswer.Text = Answer
       Case "Inches" ' change centimeters to inches
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) / 2.54
+        Answer = varnum / 2.54
         txtConvAnswer.Text = Answer
       Case "Feet" ' change centimeters to feet
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) / 2.54 / 12.0
+        Answer = varnum / 2.54 / 12.0
         txtConvAnswer.Text = Answer
       Case "Yards" ' change centimeters to yards
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) / 2.54 / 12.0 / 3.0
+        Answer = varnum / 2.54 / 12.0 / 3.0
         txtConvAnswer.Text = Answer
       Case "Miles" ' change centimeters to miles
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) / 2.54 / 12.0 / 5280.0
+        Answer = varnum / 2.54 / 12.0 / 5280.0
         txtConvAnswer.Text = Answer
     End Select
   End Function
@@ -321,19 +321,19 @@ Partial Public Class Form1
         Dim Answer As Decimal
         ' Meters go to centimeters in Decimal before the inch chain, so 0.9144 m gives 36 in, 3 ft
         ' or 1 yd.
-        Answer = Convert.ToDouble(varnum * 100) / 2.54
+        Answer = varnum * 100 / 2.54
         txtConvAnswer.Text = Answer
       Case "Feet" ' change meters to feet
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 100) / 2.54 / 12.0
+        Answer = varnum * 100 / 2.54 / 12.0
         txtConvAnswer.Text = Answer
       Case "Yards" ' change meters to yards
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 100) / 2.54 / 12.0 / 3.0
+        Answer = varnum * 100 / 2.54 / 12.0 / 3.0
         txtConvAnswer.Text = Answer
       Case "Miles" ' change meters to miles
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 100) / 2.54 / 12.0 / 5280.0
+        Answer = varnum * 100 / 2.54 / 12.0 / 5280.0
         txtConvAnswer.Text = Answer
     End Select
   End Function
@@ -362,19 +362,19 @@ Partial Public Class Form1
         txtConvAnswer.Text = Answer
       Case "Inches" ' change kilometers to inches
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 1000 * 100) / 2.54
+        Answer = varnum * 1000 * 100 / 2.54
         txtConvAnswer.Text = Answer
       Case "Feet" ' change kilometers to feet
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 1000 * 100) / 2.54 / 12.0
+        Answer = varnum * 1000 * 100 / 2.54 / 12.0
         txtConvAnswer.Text = Answer
       Case "Yards" ' change kilometers to yards
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 1000 * 100) / 2.54 / 12.0 / 3.0
+        Answer = varnum * 1000 * 100 / 2.54 / 12.0 / 3.0
         txtConvAnswer.Text = Answer
       Case "Miles" ' change kilometers to miles
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 1000 * 100) / 2.54 / 12.0 / 5280.0
+        Answer = varnum * 1000 * 100 / 2.54 / 12.0 / 5280.0
         txtConvAnswer.Text = Answer
     End Select
   End Function
@@ -386,19 +386,19 @@ Partial Public Class Form1
     Select Case cboTo.Text()
       Case "Millimeters" 'change inches to millimeters
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) * 2.54 * 10
+        Answer = varnum * 2.54 * 10
         txtConvAnswer.Text = Answer
       Case "Centimeters" ' Change inches to centimeters
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) * 2.54
+        Answer = varnum * 2.54
         txtConvAnswer.Text = Answer
       Case "Meters" ' Change inches to meters
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) * 2.54 / 100
+        Answer = varnum * 2.54 / 100
         txtConvAnswer.Text = Answer
       Case "Kilometers" ' change inches to kilometers
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum) * 2.54 / 100 / 1000.0
+        Answer = varnum * 2.54 / 100 / 1000.0
         txtConvAnswer.Text = Answer
       Case "Inches" ' change inches to inches
         Dim Answer As Decimal
@@ -428,19 +428,19 @@ Partial Public Class Form1
       Case "Millimeters" 'change yards to millimeters
         Dim Answer As Decimal
         ' 1 yd is 36 in, so 1 yd gives 91.44 cm or 914.4 mm.
-        Answer = Convert.ToDouble(varnum * 3 * 12) * 2.54 * 10.0
+        Answer = varnum * 3 * 12 * 2.54 * 10.0
         txtConvAnswer.Text = Answer
       Case "Centimeters" ' Change yards to centimeters
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 3 * 12) * 2.54
+        Answer = varnum * 3 * 12 * 2.54
         txtConvAnswer.Text = Answer
       Case "Meters" ' Change yards to meters
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 3 * 12) * 2.54 / 100
+        Answer = varnum * 3 * 12 * 2.54 / 100
         txtConvAnswer.Text = Answer
       Case "Kilometers" ' change yards to kilometers
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 3 * 12) * 2.54 / 100 / 1000.0
+        Answer = varnum * 3 * 12 * 2.54 / 100 / 1000.0
         txtConvAnswer.Text = Answer
       Case "Inches" ' change yards to inches
         Dim Answer As Decimal
@@ -470,19 +470,19 @@ Partial Public Class Form1
       Case "Millimeters" 'change miles to millimeters
         Dim Answer As Decimal
         ' 63360 in per mile, so 1 mile gives 1609344 mm or 1609.344 m.
-        Answer = Convert.ToDouble(varnum * 5280 * 12) * 2.54 * 10.0
+        Answer = varnum * 5280 * 12 * 2.54 * 10.0
         txtConvAnswer.Text = Answer
       Case "Centimeters" ' Change miles to centimeters
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 5280 * 12) * 2.54
+        Answer = varnum * 5280 * 12 * 2.54
         txtConvAnswer.Text = Answer
       Case "Meters" ' Change miles to meters
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 5280 * 12) * 2.54 / 100
+        Answer = varnum * 5280 * 12 * 2.54 / 100
         txtConvAnswer.Text = Answer
       Case "Kilometers" ' change miles to kilometers
         Dim Answer As Decimal
-        Answer = Convert.ToDouble(varnum * 5280 * 12) * 2.54 / 100 / 1000.0
+        Answer = varnum * 5280 * 12 * 2.54 / 100 / 1000.0
         txtConvAnswer.Text = Answer
       Case "Inches" ' change miles to inches
         Dim Answer As Decimal
