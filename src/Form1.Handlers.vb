@@ -9,9 +9,8 @@ Partial Public Class Form1
         Dim converted As Decimal
         ' The box must hold numeric text here; letters cannot be converted to Decimal.
         Dim temp As Decimal = txtToConvert.Text
-        Dim cunit As String = cboTo.Text
 
-        Select Case cunit
+        Select Case cboTo.Text
             Case "Millimeters"
                 ' Feet go to inches (x 12), then centimeters (x 2.54), then millimeters (x 10): 1
                 ' foot gives 12 in, 30.48 cm and 304.8 mm. 2.54 is a Double literal, so these
@@ -531,11 +530,10 @@ Partial Public Class Form1
     Private Sub btnConvConvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvConvert.Click
 
         Dim sane As Boolean
-        Dim yes As Boolean = True
         sane = do_cmd_sanity_check_conv(0)
         If sane = False Then
             MsgBox("Please input all data")
-        ElseIf sane = yes Then
+        ElseIf sane = True Then
             do_cmd_conv()
         End If
 
